@@ -461,7 +461,7 @@ Partial Public Class FrmMain
 
     End Sub
 
-    Private Sub C1Sizer1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub C1Sizer1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles C1Sizer1.Click
 
     End Sub
 
@@ -612,6 +612,129 @@ Partial Public Class FrmMain
     Private Sub cmdmainback_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmdmainback.Click
         scrMode_frmdbo_CustData = ""
         PreviousRecord()
+
+    End Sub
+
+
+    Private Sub cmdmainadd_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmdmainadd.Click
+        leftToolBar_ButtonClick(leftToolBar, New ToolBarButtonClickEventArgs(newButton))
+    End Sub
+
+    Private Sub cmdmainedit_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmdmainedit.Click
+        scrMode_frmdbo_CustData = "Edit"
+        InputEnable()
+    End Sub
+
+    Private Sub cmdmainupdate_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmdmainupdate.Click
+        rightToolBar_ButtonClick(rightToolBar, New ToolBarButtonClickEventArgs(okButton))
+    End Sub
+
+    Private Sub cmdcancel_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmdcancel.Click
+        rightToolBar_ButtonClick(rightToolBar, New ToolBarButtonClickEventArgs(notOkButton))
+    End Sub
+
+    Private Sub cmdMainDelete_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmdMainDelete.Click
+        leftToolBar_ButtonClick(leftToolBar, New ToolBarButtonClickEventArgs(deleteButton))
+    End Sub
+
+    Private Sub cmdmainsearch_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmdmainsearch.Click
+        cmbSelect.Visible = True
+        cmbCondition.Visible = True
+        topToolBar.Visible = True
+    End Sub
+
+    Private Sub cmdshowall_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmdshowall.Click
+        filterRec1()
+    End Sub
+
+    Private Sub topToolBar_ButtonClick(ByVal sender As Object, ByVal e As System.Windows.Forms.ToolBarButtonClickEventArgs) Handles topToolBar.ButtonClick
+        Select Case topToolBar.Buttons.IndexOf(e.Button)
+            Case 0 'Filter
+                strSQL = CL.getMoreString("GoodStanding, ", "BirthDate, ", "IDCust, ", "TransactionAmount, ", cmbSelectValue, "dbo", "CustData", cmbCondition.Text, IIf(cmbSelectValue = "BirthDate", Format(dtS.Value, "yyyy-MM-dd"), txtFilter.Text), "", "", "", "")
+                filterRec()
+                CurrentRecord()
+            Case 3 'All
+                filterRec1()
+        End Select
+    End Sub
+
+    Private Sub FrmMain_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
+        Select Case e.KeyCode
+            Case Keys.F1 : cmdmainadd_Click(sender, e)
+            Case Keys.F2 : cmdcancel_Click(sender, e)
+            Case Keys.F3 : cmdmainedit_Click(sender, e)
+            Case Keys.F4 : cmdmainupdate_Click(sender, e)
+            Case Keys.F5 : cmdmainsearch_Click(sender, e)
+            Case Keys.F6 : cmdmainscanid_Click(sender, e)
+            Case Keys.F7 : cmdmaincashcheck_Click(sender, e)
+        End Select
+    End Sub
+
+    Private Sub cmdmaincashcheck_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmdmaincashcheck.Click
+        FrmCashCheck.txtCustID.Text = txtIDCust.Text
+        FrmCashCheck.Show()
+    End Sub
+
+    Private Sub cmdcustomersupdate_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmdcustomersupdate.Click
+        Me.CustDataTableAdapter1.Fill(Me.CustomerDataSQLDataSet1.CustData)
+    End Sub
+
+    Private Sub cmdcheckfileupdate_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmdcheckfileupdate.Click
+        Me.CheckMaintananceBindingSource.EndEdit()
+        Me.CheckMaintananceTableAdapter.Update(Me.CustomerDataSQLDataSet.CheckMaintanance)
+    End Sub
+
+    Private Sub cmdreportscustomerreport_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmdreportscustomerreport.Click
+        CustomerReport.DataSource.ConnectionString = strSQLCnxn
+        C1PrintPreviewControl1.Document = CustomerReport
+    End Sub
+
+    Private Sub cmdreportsdailyreport_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmdreportsdailyreport.Click
+        CheckReport.DataSource.ConnectionString = strSQLCnxn
+        C1PrintPreviewControl1.Document = CheckReport
+    End Sub
+
+    Private Sub cmdreportsftbreport_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmdreportsftbreport.Click
+        frmAsciiInput.Show()
+    End Sub
+
+    Private Sub cmdLocAdd_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmdLocAdd.Click
+        Me.LocationInfoBindingSource.EndEdit()
+        Me.LocationInfoTableAdapter.Update(Me.CustomerDataSQLDataSet.LocationInfo)
+    End Sub
+
+    Private Sub cmdcasheradd_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmdcasheradd.Click
+        Me.CheckCasherBindingSource.EndEdit()
+        Me.Check_CasherTableAdapter.Update(Me.CustomerDataSQLDataSet.Check_Casher)
+    End Sub
+
+    Private Sub cmdtransadd_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmdtransadd.Click
+        Me.TransmitterBindingSource.EndEdit()
+        Me.TransmitterTableAdapter.Update(Me.CustomerDataSQLDataSet.Transmitter)
+    End Sub
+
+    Private Sub cmdhelponlinehelp_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmdhelponlinehelp.Click
+        rtabhelp_Select(sender, e)
+        WebBrowser1.Navigate(Application.StartupPath & "\Help\ObviVik.htm")
+    End Sub
+
+    Private Sub C1FlexGrid1_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles C1FlexGrid1.Click
+
+    End Sub
+
+    Private Sub C1StatusBar1_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles C1StatusBar1.Click
+
+    End Sub
+
+    Private Sub Label1_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Label1.Click
+
+    End Sub
+
+    Private Sub RibbonGroup112_DialogLauncherClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles RibbonGroup112.DialogLauncherClick
+
+    End Sub
+
+    Private Sub RibbonGroup1121_DialogLauncherClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles RibbonGroup1121.DialogLauncherClick
 
     End Sub
 

@@ -710,9 +710,150 @@ Partial Public Class FrmMain
 
 #Region "Interface Setup Control Functions"
 
+    Private Sub FrmMain_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        CL = New ClassLibrary.Func
+        myCam = New iCam
+        FillComboBoxes()
+        InitializeBiometrics()
+        Me.C1DockingTab1.Visible = True
+        rtabmain_Select(Me, e)
+        strSQLCnxn = ConnectionString.GetConnectionString()
+        If strSQLCnxn Is Nothing Then Exit Sub
+        Me.LocationInfoTableAdapter.Fill(Me.CustomerDataSQLDataSet.LocationInfo)
+        Me.Check_CasherTableAdapter.Fill(Me.CustomerDataSQLDataSet.Check_Casher)
+        Me.TransmitterTableAdapter.Fill(Me.CustomerDataSQLDataSet.Transmitter)
+        CancelAction()
+    End Sub
+
 #End Region
 
 #Region "Custom Funtions"
+
+    ''' <summary>
+    ''' Loads the IDCust keys of CustData, under the search condition in strSQL when one is set,
+    ''' into arrKey(0, n).
+    ''' </summary>
+    Private Sub GetDataSet()
+        Dim keys As New ArrayList
+        SQLCnx = New SqlConnection(strSQLCnxn)
+        SQLCmd = New SqlCommand
+        With SQLCmd
+            .Connection = SQLCnx
+            .CommandType = CommandType.Text
+            .CommandText = "SELECT [IDCust] FROM [dbo].[CustData]" & IIf(strSQL = "", "", " WHERE " & strSQL) & " ORDER BY [IDCust]"
+            Try
+                SQLCnx.Open()
+                SQLDtR = .ExecuteReader(CommandBehavior.CloseConnection)
+                While SQLDtR.Read()
+                    keys.Add(SQLDtR("IDCust"))
+                End While
+                SQLDtR.Close()
+            Catch ex As SqlException
+                MsgBox(ex.Message, vbCritical, "SQL Error")
+            Finally
+                SQLCmd = Nothing
+                SQLCnx.Close()
+            End Try
+        End With
+        recCount = keys.Count
+        Dim arrKeys(0, recCount) As Object
+        For i As Integer = 0 To recCount - 1
+            arrKeys(0, i) = keys(i)
+        Next
+        arrKey = arrKeys
+        firstRec0 = IIf(recCount > 0, arrKeys(0, 0) & "", "")
+        lastRec0 = IIf(recCount > 0, arrKeys(0, recCount - 1) & "", "")
+    End Sub
+
+    ' All customers: the search condition is dropped.
+    Private Sub GetDataSet2()
+        strSQL = ""
+        GetDataSet()
+    End Sub
+
+    ' Position of searchKeyCustData0 in arrKey, -1 when it is not there.
+    Private Function CurrentIndex() As Integer
+        For i As Integer = 0 To recCount - 1
+            If arrKey(0, i) & "" = searchKeyCustData0 & "" Then Return i
+        Next
+        Return -1
+    End Function
+
+    Private Sub MoveToRecord(ByVal index As Integer)
+        If index < 0 Or index >= recCount Then Exit Sub
+        searchKeyCustData0 = arrKey(0, index)
+        PopulateRecord()
+        CurrentRecord()
+    End Sub
+
+    Private Sub FirstRecord()
+        MoveToRecord(0)
+    End Sub
+
+    Private Sub PreviousRecord()
+        MoveToRecord(CurrentIndex() - 1)
+    End Sub
+
+    Private Sub NextRecord()
+        MoveToRecord(CurrentIndex() + 1)
+    End Sub
+
+    Private Sub LastRecord()
+        MoveToRecord(recCount - 1)
+    End Sub
+
+    Private Sub CurrentRecord()
+        If recCount = 0 Then
+            recordLabel.Text = "Record : 0 / 0"
+        Else
+            recordLabel.Text = "Record : " & (CurrentIndex() + 1) & " / " & recCount
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Leaves Add or Edit mode and shows the saved customer again, read-only: the one in
+    ''' txtIDCust when it is stored, else the one browsed before, else the first.
+    ''' </summary>
+    Private Sub CancelAction()
+        scrMode_frmdbo_CustData = ""
+        GetDataSet()
+        Dim oldKey As Object = searchKeyCustData0
+        searchKeyCustData0 = txtIDCust.Text
+        If CurrentIndex() < 0 Then searchKeyCustData0 = oldKey
+        ClearAction()
+        If CurrentIndex() < 0 Then
+            FirstRecord()
+        Else
+            MoveToRecord(CurrentIndex())
+        End If
+        CurrentRecord()
+        InputEnable(False)
+    End Sub
+
+    Private Sub ClearAction()
+        For Each ctl As Control In CustomerFields()
+            ctl.Text = ""
+        Next
+        txtIDCust.Text = ""
+        txtPicture.Text = ""
+        txtGoodStanding.Checked = False
+        If picOutput1.Image IsNot Nothing Then
+            picOutput1.Image.Dispose()
+            picOutput1.Image = Nothing
+        End If
+        Me.CustomerDataSQLDataSet.DetailsAmounts.Clear()
+    End Sub
+
+    Private Sub InputEnable(Optional ByVal bEnable As Boolean = True)
+        For Each ctl As Control In CustomerFields()
+            ctl.Enabled = bEnable
+        Next
+        txtGoodStanding.Enabled = bEnable
+    End Sub
+
+    Private Function CustomerFields() As Control()
+        Return New Control() {txtFirstName, txtLastName, txtBirthDate, txtPhone, txtAddress, txtCity, txtState, txtZipCode, txtSocial, txtComments, txtStateID, txtFingerID, txtTypeofIdentification, txtIdentificationNumber, txtTransactionAmount, txtMiddleInitial, txtSuiteNumber, txtClass, txtSex, txtHeight, txtWeight}
+    End Function
 
 #End Region
 
@@ -723,6 +864,13 @@ Partial Public Class FrmMain
 
 #Region "Setup Items in Various Combo Boxes"
 
+    Private Sub FillComboBoxes()
+        cmbSelect.Items.AddRange(New Object() {"[Select]", "I D Cust", "First Name", "Last Name", "Birth Date", "Phone", "Address", "City", "State", "Zip Code", "Social", "Good Standing", "Comments", "Picture", "State I D", "Finger I D", "Typeof Identification", "Identification Number", "Transaction Amount", "Middle Initial", "Suite Number", "Class", "Sex", "Height", "Weight"})
+        cmbCondition.Items.AddRange(New Object() {"=", "<>", ">", "<", ">=", "<=", "like", "not like", "[ALL]"})
+        cmbSelect.SelectedIndex = 0
+        cmbCondition.SelectedIndex = 0
+    End Sub
+
 #End Region
 
 #Region "ComboBox Events"
@@ -732,9 +880,14 @@ Partial Public Class FrmMain
 
 #Region "Local Field Definitions - declare all global variables here"
 
-
-
-
+    ' Mode of the customer screen: "Add", "Edit", "Delete" or "" while browsing.
+    Dim scrMode_frmdbo_CustData As String = ""
+    ' IDCust of the customer on screen, one of the keys loaded into arrKey.
+    Dim searchKeyCustData0 As Object
+    ' Column name that the caption chosen in cmbSelect maps to.
+    Dim cmbSelectValue As String = "[Select]"
+    Dim sisIdent_Current, sisIdent_Incr As Decimal
+    Dim CL As ClassLibrary.Func
 
 #End Region
 
