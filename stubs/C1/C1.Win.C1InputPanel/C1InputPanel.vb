@@ -54,7 +54,7 @@ Namespace C1.Win.C1InputPanel
             For Each c As Control In _items
                 If TypeOf c Is InputGroupHeader Then c.Width = Math.Max(ClientSize.Width - 16 - c.Margin.Horizontal, 300)
                 If TypeOf c Is InputLabel OrElse TypeOf c Is InputTextBox OrElse TypeOf c Is InputNumericBox Then
-                    c.Height = TextBoxRenderer_Height()
+                    c.Height = BoxHeight()
                 End If
                 c.Location = New Point(x + c.Margin.Left, y + c.Margin.Top)
                 x += c.Margin.Horizontal + c.Width
@@ -70,7 +70,7 @@ Namespace C1.Win.C1InputPanel
             Next
         End Sub
 
-        Private Function TextBoxRenderer_Height() As Integer
+        Private Function BoxHeight() As Integer
             Return Font.Height + 7
         End Function
     End Class
@@ -138,6 +138,9 @@ Namespace C1.Win.C1InputPanel
         Public Event BoundValueChanged As EventHandler
         Private _pushing As Boolean
 
+        Public Sub New()
+            InputBinding.Attach(Me)
+        End Sub
 
         Public Property BoundValue As Object
             Get
@@ -171,6 +174,7 @@ Namespace C1.Win.C1InputPanel
 
         Public Sub New()
             TextAlign = HorizontalAlignment.Right
+            InputBinding.Attach(Me)
         End Sub
 
         Public Property BoundValue As Object
@@ -195,6 +199,16 @@ Namespace C1.Win.C1InputPanel
     End Class
 
     Friend Module InputBinding
+        ' The boxes write their bound value themselves (below), only when the user edits it, so
+        ' that leaving a box does not rewrite an unchanged row.
+        Friend Sub Attach(box As Control)
+            AddHandler box.DataBindings.CollectionChanged,
+                Sub(sender As Object, e As System.ComponentModel.CollectionChangeEventArgs)
+                    Dim b As Binding = TryCast(e.Element, Binding)
+                    If b IsNot Nothing Then b.DataSourceUpdateMode = DataSourceUpdateMode.Never
+                End Sub
+        End Sub
+
         ' An edit typed into a bound box goes straight into the current row, inside an edit
         ' (BeginEdit) that the navigator's Apply ends and Cancel undoes.
         Friend Sub WriteBack(box As Control)

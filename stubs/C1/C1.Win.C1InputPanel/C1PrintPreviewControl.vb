@@ -150,8 +150,10 @@ Namespace C1.Win.C1Preview
             Dim bounds As New Rectangle(0, 0, 850, 1100)
             Dim margins As New Rectangle(100, 100, 650, 900)
             Try
-                bounds = doc.DefaultPageSettings.Bounds
-                Dim m As System.Drawing.Printing.Margins = doc.DefaultPageSettings.Margins
+                Dim ps As System.Drawing.Printing.PageSettings = doc.DefaultPageSettings
+                bounds.Size = New Size(ps.PaperSize.Width, ps.PaperSize.Height)
+                If ps.Landscape Then bounds.Size = New Size(bounds.Height, bounds.Width)
+                Dim m As System.Drawing.Printing.Margins = ps.Margins
                 margins = New Rectangle(m.Left, m.Top, bounds.Width - m.Left - m.Right, bounds.Height - m.Top - m.Bottom)
             Catch ex As System.Drawing.Printing.InvalidPrinterException
                 ' No printer (Mono without CUPS printers): keep a Letter page.
@@ -301,7 +303,11 @@ Namespace C1.Win.C1Preview
             If _pane.Document Is Nothing Then Return
             Using dlg As New PageSetupDialog()
                 dlg.Document = _pane.Document
-                If dlg.ShowDialog() = DialogResult.OK Then _pane.Document = _pane.Document
+                Try
+                    If dlg.ShowDialog() = DialogResult.OK Then _pane.Document = _pane.Document
+                Catch ex As System.Drawing.Printing.InvalidPrinterException
+                    MessageBox.Show(ex.Message, "Page Setup")
+                End Try
             End Using
         End Sub
 

@@ -101,6 +101,7 @@ Namespace C1.C1Report
             Next
             _pageCount = Math.Max(1, CInt(Math.Ceiling(_lines.Count / LinesPerPage())))
             _document.DocumentName = If(_title <> "", _title, ReportName)
+            _document.DefaultPageSettings.PaperSize = New System.Drawing.Printing.PaperSize("Letter", PageWidth, PageHeight)
             _document.DefaultPageSettings.Margins = New System.Drawing.Printing.Margins(PageMargin, PageMargin, PageMargin, PageMargin)
         End Sub
 
