@@ -650,7 +650,7 @@ Partial Public Class FrmMain
     Private Sub topToolBar_ButtonClick(ByVal sender As Object, ByVal e As System.Windows.Forms.ToolBarButtonClickEventArgs) Handles topToolBar.ButtonClick
         Select Case topToolBar.Buttons.IndexOf(e.Button)
             Case 0 'Filter
-                strSQL = CL.getMoreString("GoodStanding, ", "BirthDate, ", "IDCust, ", "TransactionAmount, ", cmbSelectValue, "dbo", "CustData", cmbCondition.Text, IIf(cmbSelectValue = "BirthDate", Format(dtS.Value, "yyyy-MM-dd"), txtFilter.Text), "", "", "", "")
+                strSQL = CL.getMoreString("GoodStanding, ", "BirthDate, ", "IDCust, ", "TransactionAmount, ", cmbSelectValue, "dbo", "CustData", cmbCondition.Text, IIf(cmbSelectValue = "BirthDate", Format(dtS.Value, "MM/dd/yy"), txtFilter.Text), "", "", "", "")
                 filterRec()
                 CurrentRecord()
             Case 3 'All

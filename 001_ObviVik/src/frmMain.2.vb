@@ -710,6 +710,16 @@ Partial Public Class FrmMain
 
 #Region "Interface Setup Control Functions"
 
+    Public Sub New()
+        InitializeComponent()
+        ' Mono drops the DataMember of a BindingSource whose DataSource is another BindingSource
+        ' still initializing, so the nested ones get theirs again once both are initialized.
+        Me.DetailsAmountsBindingSource.DataMember = "DetailsAmounts"
+        Me.CheckMaintananceBindingSource.DataMember = "CheckMaintanance"
+        Me.LocationInfoBindingSource.DataMember = "LocationInfo"
+        Me.CheckCasherBindingSource.DataMember = "Check_Casher"
+    End Sub
+
     Private Sub FrmMain_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         CL = New ClassLibrary.Func
         myCam = New iCam
@@ -761,8 +771,8 @@ Partial Public Class FrmMain
             arrKeys(0, i) = keys(i)
         Next
         arrKey = arrKeys
-        firstRec0 = IIf(recCount > 0, arrKeys(0, 0) & "", "")
-        lastRec0 = IIf(recCount > 0, arrKeys(0, recCount - 1) & "", "")
+        firstRec0 = If(recCount > 0, arrKeys(0, 0) & "", "")
+        lastRec0 = If(recCount > 0, arrKeys(0, recCount - 1) & "", "")
     End Sub
 
     ' All customers: the search condition is dropped.
@@ -897,9 +907,70 @@ Partial Public Class FrmMain
 
 #Region "Function to initialize the Biometrics Controls"
 
+    ''' <summary>
+    ''' Makes the fingerprint helper and starts the reader; the reader's SensorPlug event then
+    ''' starts the capture.
+    ''' </summary>
+    Private Sub InitializeBiometrics()
+        myUtil = New Util(LogList, PictureBox1, AxGrFingerXCtrl1)
+        myUtil.InitializeGrFinger()
+        Me.VerifyButton.Enabled = True
+    End Sub
+
 #End Region
 
 #Region "Fingerprint Control Functions"
+
+    ''' <summary>
+    ''' Stores the template of the last finger image for the customer in txtIDCust, and the image
+    ''' as FingerScan\IDCust.jpg.
+    ''' </summary>
+    Private Sub EnrollButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles EnrollButton.Click
+        If txtIDCust.Text = "" Then
+            MsgBox(" No customer to enroll the fingerprint for. ", MsgBoxStyle.Exclamation, " Enroll ")
+            Exit Sub
+        End If
+        If myUtil.Enroll(CInt(txtIDCust.Text)) Then
+            MsgBox(" Fingerprint enrolled for customer " & txtIDCust.Text & ". ", MsgBoxStyle.Information, " Success ")
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Finds the enrolled customer whose fingerprint matches the last image, shows its ID and
+    ''' score in the status bar and, while browsing, moves to that customer.
+    ''' </summary>
+    Private Sub IdentifyButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles IdentifyButton.Click
+        Dim score As Integer
+        Dim id As Integer = myUtil.Identify(score)
+        If id <= 0 Then
+            FingerStatus.Text = "Not identified"
+            Exit Sub
+        End If
+        FingerStatus.Text = "ID: " & id & "  Score: " & score
+        If scrMode_frmdbo_CustData <> "" Then Exit Sub
+        searchKeyCustData0 = id
+        If CurrentIndex() < 0 Then
+            ' The customer is outside the current filter: every customer is loaded again.
+            GetDataSet2()
+            searchKeyCustData0 = id
+        End If
+        PopulateRecord()
+        CurrentRecord()
+    End Sub
+
+    ''' <summary>
+    ''' Checks the last finger image against the fingerprints enrolled for the customer in txtIDCust.
+    ''' </summary>
+    Private Sub VerifyButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles VerifyButton.Click
+        If txtIDCust.Text = "" Then Exit Sub
+        Dim score As Integer
+        Dim ret As Integer = myUtil.Verify(CInt(txtIDCust.Text), score)
+        If ret = GrFingerXLib.GRConstants.GR_MATCH Then
+            MsgBox(" Fingerprint matches customer " & txtIDCust.Text & ". Score: " & score, MsgBoxStyle.Information, " Verify ")
+        ElseIf ret = GrFingerXLib.GRConstants.GR_NOT_MATCH Then
+            MsgBox(" Fingerprint does not match customer " & txtIDCust.Text & ". Score: " & score, MsgBoxStyle.Exclamation, " Verify ")
+        End If
+    End Sub
 
 #End Region
 

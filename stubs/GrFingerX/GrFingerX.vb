@@ -89,6 +89,7 @@ Namespace AxGrFingerXLib
         Private Const Blocks As Integer = 4
 
         Private initialized As Boolean
+        Private capturing As Boolean
         Private WithEvents pollTimer As New System.Windows.Forms.Timer
         Private seen As New Dictionary(Of String, Date)
         Private queryTpt As Byte()
@@ -130,18 +131,35 @@ Namespace AxGrFingerXLib
                 seen(f) = System.IO.File.GetLastWriteTime(f)
             Next
             pollTimer.Interval = 500
+            capturing = True
             pollTimer.Start()
             Return GrFingerXLib.GRConstants.GR_OK
         End Function
 
         Public Function CapStopCapture(ByVal idSensor As String) As Integer
             If idSensor <> SensorId Then Return GrFingerXLib.GRConstants.GR_ERROR_INVALID_ID_SENSOR
+            capturing = False
             pollTimer.Stop()
             Return GrFingerXLib.GRConstants.GR_OK
         End Function
 
+        ' The timer is held while the events run, so a message box shown by a handler does not let
+        ' the next tick in.
         Private Sub pollTimer_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles pollTimer.Tick
-            If Not System.IO.Directory.Exists(SensorFolder) Then Exit Sub
+            pollTimer.Stop()
+            Try
+                PollFolder()
+            Finally
+                If capturing Then pollTimer.Start()
+            End Try
+        End Sub
+
+        ' A removed sensor folder is an unplugged sensor.
+        Private Sub PollFolder()
+            If Not System.IO.Directory.Exists(SensorFolder) Then
+                RaiseEvent SensorUnplug(Me, New _IGrFingerXCtrlEvents_SensorUnplugEvent(SensorId))
+                Exit Sub
+            End If
             For Each f As String In System.IO.Directory.GetFiles(SensorFolder)
                 Dim stamp As Date = System.IO.File.GetLastWriteTime(f)
                 If seen.ContainsKey(f) AndAlso seen(f) = stamp Then Continue For
