@@ -75,6 +75,11 @@ Module TestSupport
 
     ''' <summary>A new main form, shown as the program shows it after the registration form.</summary>
     Public Function OpenMain() As FrmMain
+        ' The program reads its files beside the running exe, which is the test host here.
+        For Each name In New String() {"connectionstring.txt", "Reports\README.txt"}
+            Directory.CreateDirectory(Path.GetDirectoryName(Path.Combine(Application.StartupPath, name)))
+            File.Copy(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, name), Path.Combine(Application.StartupPath, name), True)
+        Next
         Global.ObviVik.My.MyProject.Forms.FrmMain = Nothing
         Messages.Clear()
         Answer = DialogResult.Yes
