@@ -401,7 +401,7 @@ Partial Public Class FrmMain
 
 
         ' when going from database images to a temporary one to store it.
-        Dim tempImageFile As String = Application.StartupPath & "\Pictures\" & "TempPic.jpg"
+        Dim tempImageFile As String = Path.Combine(Application.StartupPath, "Pictures", "TempPic.jpg")
         ' Holds the path of the customer's own photo: the startup folder, then \Pictures\, then
         ' the IDCust value followed by .jpg.
         Dim tempImageFile1 As String

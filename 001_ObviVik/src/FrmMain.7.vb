@@ -339,7 +339,7 @@ Partial Public Class FrmMain
 
         ' The file is named by the ID in txtIDCust, so that box must hold the customer's ID before
         ' saving. An existing photo with the same ID is overwritten.
-        picOutput1.Image.Save(Application.StartupPath & "\Pictures\" & txtIDCust.Text & ".jpg")
+        picOutput1.Image.Save(Path.Combine(Application.StartupPath, "Pictures", txtIDCust.Text & ".jpg"), Imaging.ImageFormat.Jpeg)
 
         ' The camera is closed only after a successful save. Every early exit above leaves it
         ' running.

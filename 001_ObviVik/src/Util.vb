@@ -127,7 +127,7 @@ Public Class Util
             System.IO.Directory.CreateDirectory(Application.StartupPath & "\FingerScan")
         End If
         Using bmp As Bitmap = _grfingerx.CapRawImageToBitmap(raw.img, raw.width, raw.height)
-            bmp.Save(Application.StartupPath & "\FingerScan\" & idCust & ".jpg", Imaging.ImageFormat.Jpeg)
+            bmp.Save(System.IO.Path.Combine(Application.StartupPath, "FingerScan", idCust & ".jpg"), Imaging.ImageFormat.Jpeg)
         End Using
         WriteLog("Fingerprint enrolled for customer " & idCust & ".")
         Return True
