@@ -1,0 +1,85 @@
+''' <summary>Job 14: the customer and check reports in the preview, and the FTB file.</summary>
+<Collection("UI")>
+Public Class ReportTests
+    ''' <summary>Stores the two header rows the FTB file starts with.</summary>
+    Private Sub StoreHeaders()
+        Sql("INSERT INTO Transmitter (RecordType, FEIN, TransmitterName, TransmitterName2, CompanyName, CompanyName2, MailingAddress, SuiteNumber, City, State, ZipCode, ContactPersonsLastName, ContactPersonsFirstName, ContactPhone) VALUES ('A', '123456789', 'Trans', '', 'Cash Co', '', '1 Main St', '', 'Fresno', 'CA', '93701', 'Lee', 'Ann', '5551234')")
+        Sql("INSERT INTO Check_Casher (RecordType, CompanyName, FEIN, SEIN, PermitNumber, TypeofBusiness, StreetAddress, SuiteNumber, City, State, ZipCode, PhoneNumber) VALUES ('K', 'Cash Co', '123456789', '1234567', '765', 'C', '1 Main St', '', 'Fresno', 'CA', '93701', '5551234')")
+    End Sub
+
+    Private Sub StoreCheck(ByVal custID As Integer, ByVal amount As Decimal, ByVal type As String, ByVal day As Date)
+        Sql("INSERT INTO DetailsAmounts (AccountNumber, Amount, CheckNumber, Date, Time, CustID, TypeofInstrument) VALUES ('100', @p0, '7', @p1, @p1, @p2, @p3)", amount, day, custID, type)
+    End Sub
+
+    ''' <summary>Generates the FTB file for March 2024 and returns its lines.</summary>
+    Private Function GenerateMarch(ByVal frm As FrmMain) As String()
+        Dim name = Path.Combine(Application.StartupPath, "Reports", "030124_033124.txt")
+        File.Delete(name)
+        frm.cmdreportsftbreport.PerformClick()
+        Answer = DialogResult.No
+        With Global.ObviVik.My.MyProject.Forms.frmAsciiInput
+            Assert.True(.Visible)
+            .TxtStartDate.Value = New Date(2024, 3, 1)
+            .TxtEnddate.Value = New Date(2024, 3, 31)
+            .cmdReport.PerformClick()
+            .Close()
+        End With
+        Return File.ReadAllText(name).Split(New String() {Environment.NewLine}, StringSplitOptions.None)
+    End Function
+
+    <Fact>
+    Public Sub CustomerAndCheckReportsShowOneLinePerRowOnPages()
+        FreshCustomers()
+        For n As Integer = 1 To 52 ' 51 lines fill a page
+            Sql("INSERT INTO CustData (FirstName, LastName) VALUES ('Ann', @p0)", "Name" & n)
+        Next
+        Sql("INSERT INTO CheckMaintanance (AccountNumber, CompanyName, Bad) VALUES ('1', 'Acme', 1)")
+        OnUI(Sub()
+                 Dim frm = OpenMain()
+                 frm.C1Ribbon1.SelectedTab = frm.rtabreports
+                 frm.cmdreportscustomerreport.PerformClick()
+                 With frm.C1PrintPreviewControl1.PreviewPane
+                     Assert.Equal(2, .PageCount)
+                     .StartPage = 1
+                     Assert.Equal(1, .StartPage)
+                 End With
+                 frm.cmdreportsdailyreport.PerformClick()
+                 Assert.Same(frm.CheckReport, frm.C1PrintPreviewControl1.Document)
+                 Assert.Equal(1, frm.C1PrintPreviewControl1.PreviewPane.PageCount)
+             End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub FtbFileHoldsHeadersOneRecordPerCheckAndTrailer()
+        Dim ids = FreshCustomers("Adams")
+        Sql("UPDATE CustData SET Social = '111223333', Address = '2 Elm St', City = 'Fresno', State = 'CA', ZipCode = '93702'")
+        StoreHeaders()
+        StoreCheck(ids(0), 6000, "B", New Date(2024, 3, 5))
+        StoreCheck(ids(0), 4500, "B", New Date(2024, 3, 31))
+        StoreCheck(ids(0), 300, "B", New Date(2024, 4, 1))
+        StoreCheck(ids(0), 800, "A", New Date(2024, 3, 9))
+        Dim lines As String() = Nothing
+        OnUI(Sub() lines = GenerateMarch(OpenMain()))
+        Assert.Equal(New String() {"A", "K", "B", "B", "F"}, lines.Select(Function(l) l.Substring(0, 1)).ToArray)
+        Assert.All(lines, Sub(l) Assert.Equal(400, l.Length))
+        Assert.StartsWith("A2024123456789Trans", lines(0))
+        Assert.StartsWith("KCash Co", lines(1))
+        Assert.StartsWith("B03052024111223333", lines(2))
+        Assert.StartsWith("B03312024", lines(3))
+        Assert.Equal("450000", lines(3).Substring(40, 15).Trim)
+        Assert.Equal("Adams", lines(3).Substring(55, 40).Trim)
+        Assert.StartsWith("F1    2       ", lines(4))
+    End Sub
+
+    <Fact>
+    Public Sub FtbFileWithoutAQualifyingCustomerHoldsHeadersAndTrailerOnly()
+        Dim ids = FreshCustomers("Adams", "Baker")
+        StoreHeaders()
+        StoreCheck(ids(0), 9999, "B", New Date(2024, 3, 5))
+        StoreCheck(ids(1), 20000, "A", New Date(2024, 3, 6))
+        Dim lines As String() = Nothing
+        OnUI(Sub() lines = GenerateMarch(OpenMain()))
+        Assert.Equal(New String() {"A", "K", "F"}, lines.Select(Function(l) l.Substring(0, 1)).ToArray)
+        Assert.Equal(400, lines(2).Length)
+    End Sub
+End Class
