@@ -180,6 +180,9 @@ Partial Public Class FrmMain
         If cmbSelect.Text = "[Select]" Then
             cmbSelectValue = "[Select]"
         End If
+        ' SelectedIndexChanged may come before this event and saw the old column: show the date
+        ' box or the text box for the new one.
+        cmbSelect_SelectedIndexChanged(sender, e)
     End Sub
     Private Sub txtTransactionAmount_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtTransactionAmount.KeyPress
         CL.AllowNumDotOnly(txtTransactionAmount, e)

@@ -39,7 +39,7 @@ Friend Class frmKeyRegister
         Exit Sub
 	End Sub
 	
-    Private Sub frmKeyRegister_Activated(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Me.Activated
+    Private Sub frmKeyRegister_Activated(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Me.Activated, Me.Shown
         On Error Resume Next
         ' No stored start date means no trial has begun, so Trial stays enabled.
         If GetSetting("CASHDATA", "DateStarted", "Date", "") = "" Then

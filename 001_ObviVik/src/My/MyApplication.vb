@@ -11,6 +11,8 @@ Namespace My
             If GetSetting("CASHDATA", "KEY", "KEYGEN", "") = "" Then
                 Dim frm = New ObviVik.frmKeyRegister
                 frm.Show()
+                ' Keeps it over the main form where no window manager honours TopMost (Xvfb).
+                AddHandler FrmMain.Shown, Sub() frm.BringToFront()
             Else
                 Dim frm = FrmMain
                 frm.Show()
