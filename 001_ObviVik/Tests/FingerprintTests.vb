@@ -34,6 +34,7 @@ Public Class FingerprintTests
         Dim ids = FreshCustomers("Adams", "Baker")
         OnUI(Sub()
                  Dim frm = OpenMain()
+                 Assert.Equal("Obvivik Initialized", frm.Initialize.Text)
                  PlaceFinger(frm, 1)
                  Assert.Equal("Not identified", frm.FingerStatus.Text)
                  Enroll(frm)

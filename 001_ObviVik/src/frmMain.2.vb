@@ -913,7 +913,7 @@ Partial Public Class FrmMain
     ''' </summary>
     Private Sub InitializeBiometrics()
         myUtil = New Util(LogList, PictureBox1, AxGrFingerXCtrl1)
-        myUtil.InitializeGrFinger()
+        If myUtil.InitializeGrFinger() >= 0 Then Initialize.Text = "Obvivik Initialized"
         Me.VerifyButton.Enabled = True
     End Sub
 
