@@ -20,9 +20,11 @@ Public Class FingerprintTests
         End While
     End Sub
 
-    ' The Enroll button is hidden by the designer, so its Click is raised directly.
+    ' The Enroll button shows while the customer is edited.
     Private Sub Enroll(ByVal frm As FrmMain)
-        GetType(Button).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(frm.EnrollButton, New Object() {EventArgs.Empty})
+        frm.cmdmainedit.PerformClick()
+        frm.EnrollButton.PerformClick()
+        frm.cmdcancel.PerformClick()
     End Sub
 
     Private Function Enrolled(ByVal id As Integer) As Integer

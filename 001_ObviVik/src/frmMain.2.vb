@@ -859,6 +859,8 @@ Partial Public Class FrmMain
             ctl.Enabled = bEnable
         Next
         txtGoodStanding.Enabled = bEnable
+        ' A fingerprint is enrolled while the customer is being added or edited.
+        EnrollButton.Visible = bEnable
     End Sub
 
     Private Function CustomerFields() As Control()
