@@ -456,7 +456,12 @@ Partial Public Class FrmMain
                         ' free to be replaced or deleted. The previous image is disposed first;
                         ' otherwise its lock on TempPic.jpg would make this overwrite fail.
                         File.Copy(tempImageFile1, tempImageFile, True)
-                        picOutput1.Image = Image.FromFile(tempImageFile)
+                        ' Mono's libgdiplus paints a 24-bit image read from a file black when it is drawn
+                        ' at its own size, and a photo saved from this box has the box's size. A 32-bit
+                        ' copy paints, so the photo is shown through one.
+                        Using img As Image = Image.FromFile(tempImageFile)
+                            picOutput1.Image = New Bitmap(img)
+                        End Using
                     Else
                         If picOutput1.Image IsNot Nothing Then
                             picOutput1.Image.Dispose()

@@ -20,19 +20,11 @@ Partial Class MainForm
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
         Me.components = New System.ComponentModel.Container
-        Me.lblSensorFolder = New System.Windows.Forms.Label
         Me.LogList = New System.Windows.Forms.ListBox
         Me.PictureBox1 = New System.Windows.Forms.PictureBox
         Me.RefreshTimer = New System.Windows.Forms.Timer(Me.components)
         CType(Me.PictureBox1, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.SuspendLayout()
-        '
-        'lblSensorFolder
-        '
-        Me.lblSensorFolder.Location = New System.Drawing.Point(12, 9)
-        Me.lblSensorFolder.Name = "lblSensorFolder"
-        Me.lblSensorFolder.Size = New System.Drawing.Size(560, 20)
-        Me.lblSensorFolder.TabIndex = 0
         '
         'LogList
         '
@@ -58,7 +50,6 @@ Partial Class MainForm
         'MainForm
         '
         Me.ClientSize = New System.Drawing.Size(584, 337)
-        Me.Controls.Add(Me.lblSensorFolder)
         Me.Controls.Add(Me.LogList)
         Me.Controls.Add(Me.PictureBox1)
         Me.Name = "MainForm"
@@ -67,7 +58,6 @@ Partial Class MainForm
         Me.ResumeLayout(False)
 
     End Sub
-    Friend WithEvents lblSensorFolder As System.Windows.Forms.Label
     Friend WithEvents LogList As System.Windows.Forms.ListBox
     Friend WithEvents PictureBox1 As System.Windows.Forms.PictureBox
     Friend WithEvents RefreshTimer As System.Windows.Forms.Timer

@@ -1,5 +1,5 @@
 ''' <summary>
-''' Finger Scanner configuration window: the sensor's folder, the reader's log and its last image,
+''' Finger Scanner configuration window: the reader's log and its last image,
 ''' copied from the main form's LogList and PictureBox1 while the window is open.
 ''' </summary>
 Public Class MainForm
@@ -8,7 +8,6 @@ Public Class MainForm
     Private shownImage As Image
 
     Private Sub MainForm_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        lblSensorFolder.Text = "Sensor folder: " & FrmMain.AxGrFingerXCtrl1.SensorFolder
         RefreshFromMain()
         RefreshTimer.Start()
     End Sub
