@@ -220,15 +220,9 @@ Namespace C1.Win.C1Ribbon
         End Sub
     End Class
 
+    ' Holds its items in a row, as a menu does.
     Public Class RibbonConfigToolBar
-        Inherits RibbonItem
-
-        Public ReadOnly Property Items As RibbonCollection(Of RibbonItem)
-
-        Public Sub New()
-            MyBase.New(New FlowLayoutPanel With {.AutoSize = True})
-            Items = New RibbonCollection(Of RibbonItem)(Sub(i) Ctl.Controls.Add(i.Ctl))
-        End Sub
+        Inherits RibbonMenu
     End Class
 
     ''' <summary>A group: its items in a row, its caption below, and a launcher button when
