@@ -142,17 +142,21 @@ Namespace C1.Win.C1InputPanel
             InputBinding.Attach(Me)
         End Sub
 
-        Public Property BoundValue As Object
+        Public Overridable Property BoundValue As Object
             Get
                 Return Text
             End Get
             Set(value As Object)
-                Dim s As String = If(value Is Nothing OrElse Convert.IsDBNull(value), "", value.ToString())
-                _pushing = True
-                If s <> Text Then Text = s
-                _pushing = False
+                ShowValue(If(value Is Nothing OrElse Convert.IsDBNull(value), "", value.ToString()))
             End Set
         End Property
+
+        ' Shows a value from the data source without writing it back.
+        Protected Sub ShowValue(s As String)
+            _pushing = True
+            If s <> Text Then Text = s
+            _pushing = False
+        End Sub
 
         Protected Overrides Sub OnTextChanged(e As EventArgs)
             MyBase.OnTextChanged(e)
@@ -163,10 +167,7 @@ Namespace C1.Win.C1InputPanel
 
     ' A numeric box: a text box holding a number in the range Minimum..Maximum, shown with Format.
     Public Class InputNumericBox
-        Inherits TextBox
-
-        Public Event BoundValueChanged As EventHandler
-        Private _pushing As Boolean
+        Inherits InputTextBox
 
         Public Property Format As String = ""
         Public Property Minimum As Decimal = 0D
@@ -174,28 +175,18 @@ Namespace C1.Win.C1InputPanel
 
         Public Sub New()
             TextAlign = HorizontalAlignment.Right
-            InputBinding.Attach(Me)
         End Sub
 
-        Public Property BoundValue As Object
+        Public Overrides Property BoundValue As Object
             Get
                 Dim d As Decimal
                 If Decimal.TryParse(Text, d) Then Return Math.Min(Math.Max(d, Minimum), Maximum)
                 Return DBNull.Value
             End Get
             Set(value As Object)
-                Dim s As String = If(value Is Nothing OrElse Convert.IsDBNull(value), "", CDec(value).ToString(Format))
-                _pushing = True
-                If s <> Text Then Text = s
-                _pushing = False
+                ShowValue(If(value Is Nothing OrElse Convert.IsDBNull(value), "", CDec(value).ToString(Format)))
             End Set
         End Property
-
-        Protected Overrides Sub OnTextChanged(e As EventArgs)
-            MyBase.OnTextChanged(e)
-            RaiseEvent BoundValueChanged(Me, EventArgs.Empty)
-            If Not _pushing Then InputBinding.WriteBack(Me)
-        End Sub
     End Class
 
     Friend Module InputBinding

@@ -165,14 +165,7 @@ Namespace C1.Win.C1Ribbon
     End Class
 
     Public Class RibbonToggleGroup
-        Inherits RibbonItem
-
-        Public ReadOnly Property Items As RibbonCollection(Of RibbonItem)
-
-        Public Sub New()
-            MyBase.New(New FlowLayoutPanel With {.AutoSize = True})
-            Items = New RibbonCollection(Of RibbonItem)(Sub(i) Ctl.Controls.Add(i.Ctl))
-        End Sub
+        Inherits RibbonMenu
 
         Public Property AllowAllButtonsUp As Boolean = True
     End Class
