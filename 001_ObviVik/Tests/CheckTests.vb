@@ -1,12 +1,13 @@
 ''' <summary>Job 11: cashing a check; job 13: the Customers and Check File tabs.</summary>
 <Collection("UI")>
 Public Class CheckTests
-    ''' <summary>Opens Cash Check for the main page's customer and types the account, which runs its lookup.</summary>
+    ''' <summary>Opens Cash Check for the main page's customer, types the account and moves on as Tab does, which runs its lookup.</summary>
     Private Function StartCheck(ByVal frm As FrmMain, ByVal account As String) As FrmCashCheck
         frm.cmdmaincashcheck.PerformClick()
         Dim cash = Global.ObviVik.My.MyProject.Forms.FrmCashCheck
         cash.txtAccountNumber.Text = account
-        GetType(Control).GetMethod("OnLostFocus", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(cash.txtAccountNumber, New Object() {EventArgs.Empty})
+        cash.txtAccountNumber.Focus()
+        cash.txtCheckNumber.Focus()
         Return cash
     End Function
 
@@ -49,6 +50,22 @@ Public Class CheckTests
              End Sub)
         Assert.Equal(1, CInt(Sql("SELECT COUNT(*) FROM CheckMaintanance")))
         Assert.Equal(1, CInt(Sql("SELECT COUNT(*) FROM DetailsAmounts WHERE AccountNumber = '777'")))
+    End Sub
+
+    <Fact>
+    Public Sub ARefusedCheckIsReportedAndCanBeCorrected()
+        FreshCustomers("Adams")
+        OnUI(Sub()
+                 Dim cash = StartCheck(OpenMain(), "555")
+                 FinishCheck(cash, "Initech", "abc")
+                 Assert.True(cash.Visible)
+                 Assert.Single(Messages)
+                 cash.txtAmount.Text = "75"
+                 cash.cmdOK.PerformClick()
+                 Assert.False(cash.Visible)
+             End Sub)
+        Assert.Equal(1, CInt(Sql("SELECT COUNT(*) FROM CheckMaintanance")))
+        Assert.Equal(75D, CDec(Sql("SELECT Amount FROM DetailsAmounts")))
     End Sub
 
     <Fact>

@@ -5,8 +5,8 @@
 <Collection("UI")>
 Public Class ClassLibraryTests
     ' The search condition for a column, condition and text, with the column lists FrmMain passes.
-    Private Function Condition(ByVal column As String, ByVal cond As String, ByVal text As String) As String
-        Return New ClassLibrary.Func().getMoreString("GoodStanding, ", "BirthDate, ", "IDCust, ", "TransactionAmount, ", column, "dbo", "CustData", cond, text, "", "", "", "")
+    Private Function Condition(ByVal column As String, ByVal cond As String, ByVal text As String, Optional ByVal before As String = "") As String
+        Return New ClassLibrary.Func().getMoreString("GoodStanding, ", "BirthDate, ", "IDCust, ", "TransactionAmount, ", column, "dbo", "CustData", cond, text, "", "", "", before)
     End Function
 
     <Fact>
@@ -16,6 +16,7 @@ Public Class ClassLibraryTests
         Assert.Equal(" [dbo].[CustData].[GoodStanding]= 1 ", Condition("GoodStanding", "=", "True"))
         Assert.Equal(" [dbo].[CustData].[LastName] like 'O''B%' ", Condition("LastName", "like", "O'B"))
         Assert.Equal(" [dbo].[CustData].[BirthDate]<> '01/02/80' ", Condition("BirthDate", "<>", "01/02/80"))
+        Assert.Equal(" [dbo].[CustData].[IDCust] > 5 and [dbo].[CustData].[BirthDate]<> '01/02/80' ", Condition("BirthDate", "<>", "01/02/80", " [dbo].[CustData].[IDCust] > 5 and"))
         Assert.Equal("", Condition("LastName", "[ALL]", "Smith"))
     End Sub
 

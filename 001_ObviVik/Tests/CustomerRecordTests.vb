@@ -87,8 +87,36 @@ Public Class CustomerRecordTests
                  Sql("UPDATE [dbo].[CustData] SET FirstName = 'Theirs' WHERE IDCust = @p0", ids(0))
                  frm.cmdmainupdate.PerformClick()
                  Assert.Equal("Theirs", frm.txtFirstName.Text)
+                 Assert.Equal({"Record was changed by another user! Your changes were not saved."}, Messages)
              End Sub)
         Assert.Equal("Theirs", Sql("SELECT FirstName FROM [dbo].[CustData] WHERE IDCust = @p0", ids(0)))
+    End Sub
+
+    <Fact>
+    Public Sub AmountIsReadWithItsPointUnderAnotherCultureAndANonNumberIsRefused()
+        Dim ids = FreshCustomers("Adams")
+        OnUI(Sub()
+                 Dim kept = Threading.Thread.CurrentThread.CurrentCulture
+                 Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("fr-FR")
+                 Try
+                     Dim frm = OpenMain()
+                     frm.cmdmainedit.PerformClick()
+                     frm.txtTransactionAmount.Text = "."
+                     frm.cmdmainupdate.PerformClick()
+                     Assert.Equal({"Transaction Amount is not a number!"}, Messages)
+                     Assert.True(frm.txtLastName.Enabled)
+                     frm.txtTransactionAmount.Text = "12.50"
+                     frm.cmdmainupdate.PerformClick()
+                     Assert.Equal(12.5D, CDec(Sql("SELECT TransactionAmount FROM [dbo].[CustData] WHERE IDCust = @p0", ids(0))))
+                     ' The amount shown is saved again unchanged.
+                     frm.cmdmainedit.PerformClick()
+                     frm.txtLastName.Text = "Abbot"
+                     frm.cmdmainupdate.PerformClick()
+                 Finally
+                     Threading.Thread.CurrentThread.CurrentCulture = kept
+                 End Try
+             End Sub)
+        Assert.Equal(12.5D, CDec(Sql("SELECT TransactionAmount FROM [dbo].[CustData] WHERE LastName = 'Abbot'")))
     End Sub
 
     <Fact>

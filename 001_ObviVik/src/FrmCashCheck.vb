@@ -60,6 +60,7 @@ Public Class FrmCashCheck
                 frmAlert.Show()
             End If
         End While
+        SQLDtr.Close()
         SerialPort1.Close()
     End Sub
 
@@ -120,6 +121,8 @@ Public Class FrmCashCheck
                 cmdResults = .ExecuteNonQuery()
             End With
             SQLConn.Close()
+            ' Stored now, so OK after a failed check insert does not store the company again.
+            newCompany = False
         End If
 
         'Insert into database
@@ -168,7 +171,15 @@ Public Class FrmCashCheck
 
             SQLConn.Open()
 
-            cmdResults = .ExecuteNonQuery()
+            ' A refused check (an amount that is not a number, say) is reported and the dialog
+            ' stays open to correct it.
+            Try
+                cmdResults = .ExecuteNonQuery()
+            Catch ex As SqlException
+                SQLConn.Close()
+                MsgBox(ex.Errors(0).Message, MsgBoxStyle.Critical, "SQL Error")
+                Exit Sub
+            End Try
         End With
         SQLConn.Close()
         ' Refreshes the main form's history for its current customer; CInt throws if txtIDCust is
@@ -214,9 +225,13 @@ Public Class FrmCashCheck
     Public Sub updateTextBox()
         With txtAccountNumber
             .AppendText(SerialPort1.ReadExisting)
-            ' The TAB moves focus off the account field, which runs the lookup in LostFocus and
+            ' The number can arrive in several pieces; the scanner ends it with Enter. Only then
+            ' the TAB moves focus off the account field, which runs the lookup in LostFocus and
             ' closes the port.
-            SendKeys.Send("{TAB}")
+            If .Text.EndsWith(vbCr) Or .Text.EndsWith(vbLf) Then
+                .Text = .Text.TrimEnd(ControlChars.Cr, ControlChars.Lf)
+                SendKeys.Send("{TAB}")
+            End If
         End With
     End Sub
 

@@ -26,7 +26,7 @@ Partial Public Class FrmMain
             .Connection = SQLCnx
             .CommandType = CommandType.Text
 
-            If scrMode_frmdbo_CustData = "Add" Then
+            If scrMode_frmdbo_CustData = "Add" Or scrMode_frmdbo_CustData = "Copy" Then
                 '   Add and Copy Mode
                 .CommandText = " INSERT INTO [dbo].[CustData] " & _
                                 " ( " & _
@@ -81,9 +81,9 @@ Partial Public Class FrmMain
                                 " )"
             End If
 
-            ' Every mode other than "Add" gets this text. It needs @IDCust and @upsize_ts, and
-            ' both are bound only when the mode is "Edit".
-            If scrMode_frmdbo_CustData <> "Add" Then
+            ' Every mode other than "Add" and "Copy" gets this text. It needs @IDCust and @upsize_ts,
+            ' and both are bound only when the mode is "Edit".
+            If scrMode_frmdbo_CustData <> "Add" And scrMode_frmdbo_CustData <> "Copy" Then
                 '   Edit Mode
                 .CommandText = " UPDATE [dbo].[CustData] SET " & _
                                 " [FirstName] = @FirstName, " & _
@@ -156,11 +156,16 @@ Partial Public Class FrmMain
                 .Parameters.Add(prmTypeofIdentification)
                 Dim prmIdentificationNumber As New SqlParameter("@IdentificationNumber", txtIdentificationNumber.Text)
                 .Parameters.Add(prmIdentificationNumber)
-                ' An empty box is saved as 0, and "12.50" becomes 12.50 under a culture that uses
-                ' a point as the decimal separator. Text that is not a number makes
-                ' Convert.ToDecimal throw a FormatException, and the SqlException handlers below
-                ' do not catch it.
-                Dim prmTransactionAmount As New SqlParameter("@TransactionAmount", Convert.ToDecimal(IIf(txtTransactionAmount.Text = "", 0, txtTransactionAmount.Text)))
+                ' An empty box is saved as 0. The box takes digits and one point, so "12.50" is
+                ' 12.50 under any culture. Text that is not such a number is refused and the
+                ' screen stays as it is.
+                Dim decTransactionAmount As Decimal
+                If Not Decimal.TryParse(IIf(txtTransactionAmount.Text = "", "0", txtTransactionAmount.Text), Globalization.NumberStyles.AllowDecimalPoint, Globalization.CultureInfo.InvariantCulture, decTransactionAmount) Then
+                    Me.Cursor = Cursors.Default
+                    MsgBox(" Transaction Amount is not a number! ", MsgBoxStyle.Exclamation, " Transaction Amount ")
+                    Exit Sub
+                End If
+                Dim prmTransactionAmount As New SqlParameter("@TransactionAmount", decTransactionAmount)
                 .Parameters.Add(prmTransactionAmount)
                 Dim prmMiddleInitial As New SqlParameter("@MiddleInitial", txtMiddleInitial.Text)
                 .Parameters.Add(prmMiddleInitial)
@@ -224,7 +229,12 @@ Partial Public Class FrmMain
                             MsgBox(" Record successfully added! ", MsgBoxStyle.Information, " Success ")
                             CancelAction()
                         End If
-                        If scrMode_frmdbo_CustData = "Edit" Then
+                        ' No row changed means another user changed the record since it was
+                        ' read (its stamp differs), so the edits were not saved.
+                        If scrMode_frmdbo_CustData = "Edit" And CmdResults = 0 Then
+                            MsgBox(" Record was changed by another user! Your changes were not saved. ", MsgBoxStyle.Exclamation, " Not Saved ")
+                            CancelAction()
+                        ElseIf scrMode_frmdbo_CustData = "Edit" Then
                             MsgBox(" Record successfully updated! ", MsgBoxStyle.Information, " Success ")
                             CancelAction()
                         End If
@@ -475,7 +485,7 @@ Partial Public Class FrmMain
                     txtFingerID.Text = IIf(SQLDtR("FingerID") Is DBNull.Value, "", SQLDtR("FingerID"))
                     txtTypeofIdentification.Text = IIf(SQLDtR("TypeofIdentification") Is DBNull.Value, "", SQLDtR("TypeofIdentification"))
                     txtIdentificationNumber.Text = IIf(SQLDtR("IdentificationNumber") Is DBNull.Value, "", SQLDtR("IdentificationNumber"))
-                    txtTransactionAmount.Text = IIf(SQLDtR("TransactionAmount") Is DBNull.Value, "", SQLDtR("TransactionAmount"))
+                    txtTransactionAmount.Text = IIf(SQLDtR("TransactionAmount") Is DBNull.Value, "", Convert.ToString(SQLDtR("TransactionAmount"), Globalization.CultureInfo.InvariantCulture))
                     txtMiddleInitial.Text = IIf(SQLDtR("MiddleInitial") Is DBNull.Value, "", SQLDtR("MiddleInitial"))
                     txtSuiteNumber.Text = IIf(SQLDtR("SuiteNumber") Is DBNull.Value, "", SQLDtR("SuiteNumber"))
                     txtClass.Text = IIf(SQLDtR("Class") Is DBNull.Value, "", SQLDtR("Class"))

@@ -14,9 +14,8 @@ Friend Class frmAsciiInput
     Dim cmdResults As Integer
 	
     Private Sub cmdReport_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdReport.Click
-        ' Any runtime error makes execution continue with the next statement, so later steps still
-        ' run when a query or a field read fails.
-        On Error Resume Next
+        ' Any runtime error stops the report: its message is shown and no file is written.
+        On Error GoTo ReportError
 
         SQLConn = New SqlClient.SqlConnection(strSQLCnxn)
         SQLCmd = New SqlClient.SqlCommand
@@ -97,6 +96,7 @@ Friend Class frmAsciiInput
             strData = strData & Space(215)
         Loop
         Hdr_record = Hdr_record & System.Environment.NewLine & strData
+        SQLDtr.Close()
 
         'Build the custData and detailAmount table based on the specs
         ' this is a complicated report however
@@ -113,8 +113,8 @@ Friend Class frmAsciiInput
         ' Both Fill calls run this same query, so each table holds the full joined rows, and row
         ' cntr of either table is the same detail. The threshold subquery sums type 'B' amounts
         ' over all dates, not only the chosen range. The subtotal logic below expects rows of one
-        ' customer to be adjacent.
-        Dim sqlAdapter As SqlClient.SqlDataAdapter = New SqlClient.SqlDataAdapter("Select C.*, D.* From CustData C, DetailsAmounts D Where C.IDCust=D.CustID And D.TypeOfInstrument='B' And D.Date Between @StartDate and @EndDate And D.CustID In (select custID From DetailsAmounts Where TypeOfInstrument='B' Group By CustID Having Sum(Amount) >= 10000)", SQLConn)
+        ' customer to be adjacent, so they are ordered by customer.
+        Dim sqlAdapter As SqlClient.SqlDataAdapter = New SqlClient.SqlDataAdapter("Select C.*, D.* From CustData C, DetailsAmounts D Where C.IDCust=D.CustID And D.TypeOfInstrument='B' And D.Date Between @StartDate and @EndDate And D.CustID In (select custID From DetailsAmounts Where TypeOfInstrument='B' Group By CustID Having Sum(Amount) >= 10000) Order By D.CustID", SQLConn)
         sqlAdapter.SelectCommand.Parameters.AddWithValue("@StartDate", TxtStartDate.Value)
         sqlAdapter.SelectCommand.Parameters.AddWithValue("@EndDate", TxtEnddate.Value)
 
@@ -140,7 +140,8 @@ Friend Class frmAsciiInput
         Dim Trailer_Data As String
         Dim X As String
 
-        For Each custRow In datSet.Tables("CustData").Rows
+        ' One pass per detail row, and one more that writes the last customer's C record.
+        For cntrRow As Integer = 0 To detailRows
             ' The loop stops once all detailRows detail records have been written.
             If DetailNumber = (detailRows + 4) Then
                 Exit For
@@ -212,11 +213,12 @@ Friend Class frmAsciiInput
                 RecordNumber = RecordNumber + 1
                 TaxPayerCount = TaxPayerCount + 1
 
-                Amount = Amount + Format(datSet.Tables("DetailsAmounts").Rows(cntr)("Amount"), "#")
+                ' Val: an amount under one dollar formats as "" and adds 0.
+                Amount = Amount + Val(Format(datSet.Tables("DetailsAmounts").Rows(cntr)("Amount"), "#"))
                 strData = strData & Space(160)
                 Hdr_record = Hdr_record & System.Environment.NewLine & strData
                 cntr = cntr + 1
-                If cntr > datSet.Tables("CustData").Rows.Count Then
+                If cntr >= datSet.Tables("CustData").Rows.Count Then
                     cntr = cntr - 1
                     lastSSN = datSet.Tables("DetailsAmounts").Rows(cntr)("CustId")
                 End If
@@ -245,7 +247,11 @@ Friend Class frmAsciiInput
         Dim strFileName As String = Application.StartupPath & "\Reports\" & Format(TxtStartDate.Value, "MMddyy") & "_" & Format(TxtEnddate.Value, "MMddyy") & ".txt"
         System.Console.WriteLine(strFileName)
 
-        SaveTextToFile(Hdr_record, strFileName)
+        Dim strErrInfo As String = ""
+        If Not SaveTextToFile(Hdr_record, strFileName, strErrInfo) Then
+            MsgBox(strErrInfo, MsgBoxStyle.Critical, "Report")
+            Exit Sub
+        End If
         Dim intResult As Byte
         intResult = MsgBox("do you want to view the file", MsgBoxStyle.Question + MsgBoxStyle.YesNo)
 
@@ -253,14 +259,20 @@ Friend Class frmAsciiInput
             Call Shell("notepad """ & strFileName & """", AppWinStyle.NormalFocus)
 
         End If
+        Exit Sub
+
+ReportError:
+        SQLConn.Close()
+        MsgBox(Err.Description, MsgBoxStyle.Critical, "Report")
     End Sub
 
     ''' <summary>
     ''' Pads on the right with spaces or cuts to fieldSize. For example, ("AB", 4) gives "AB  " and
-    ''' ("ABCDEF", 4) gives "ABCD". With Option Strict Off, numeric arguments are converted to
-    ''' strings on the way in.
+    ''' ("ABCDEF", 4) gives "ABCD". Numbers are converted to strings, and an empty (NULL) column
+    ''' gives a field of spaces.
     ''' </summary>
-    Private Function SetToSize(ByRef fieldData As String, ByRef fieldSize As Short) As String
+    Private Function SetToSize(ByVal fieldData As Object, ByRef fieldSize As Short) As String
+        fieldData = If(IsDBNull(fieldData), "", CStr(fieldData))
         If Len(fieldData) > fieldSize Then
             Return (Microsoft.VisualBasic.Left(fieldData, fieldSize))
         ElseIf Len(fieldData) < fieldSize Then
@@ -297,7 +309,7 @@ Friend Class frmAsciiInput
 		End Try
 	End Function
 	
-    Private Function SaveTextToFile(ByVal strData As String, ByVal FullPath As String, Optional ByVal ErrInfo As String = "") As Boolean
+    Private Function SaveTextToFile(ByVal strData As String, ByVal FullPath As String, Optional ByRef ErrInfo As String = "") As Boolean
         Dim bAns As Boolean = False
         Dim objReader As StreamWriter
         Try

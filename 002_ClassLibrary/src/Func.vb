@@ -113,6 +113,11 @@ Public Class Func
                     xxxGet = xxxGet & " [" & SqlName(searchOwner) & "].[" & SqlName(searchTable) & "].[" & SqlName(cmbSelectValue) & "]" _
                         & cmbConditionText & " " & IIf(txtFilterText = "True", 1, 0) & " " & mCriteria
 
+                ElseIf mType = 4 Then
+                    ' build first part of the SQL filter string:
+                    xxxGet = xxxGet & " [" & SqlName(searchOwner) & "].[" & SqlName(searchTable) & "].[" & SqlName(cmbSelectValue) & "]" _
+                        & cmbConditionText & " '" & SqlLiteral(txtFilterText) & "' " & mCriteria
+
                 End If
 
                 Return xxxGet
@@ -291,14 +296,16 @@ Public Class Func
 
         If drSQL.HasRows = True Then
             While drSQL.Read()
-                Return drSQL.GetValue(0)
+                getFieldDescription = drSQL.GetValue(0)
+                Exit While
             End While
         Else
-            Return ""
+            getFieldDescription = ""
         End If
 
         drSQL.Close()
         cnxnSQL.Close()
+        Exit Function
 
 cmdError:
         Select Case Err.Number

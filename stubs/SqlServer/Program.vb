@@ -91,7 +91,8 @@ Module Schema
 
     ' T-SQL CREATE TABLE to SQLite: IDENTITY becomes INTEGER PRIMARY KEY AUTOINCREMENT, (max)
     ' sizes are dropped, declared type names are kept (the server reads them back to type result
-    ' columns), and each timestamp column gets triggers that give it a new 8-byte value on every
+    ' columns), a number column refuses text that is not a number (as SQL Server refuses to
+    ' convert it), and each timestamp column gets triggers that give it a new 8-byte value on every
     ' insert and update.
     Function CreateTable(st As String) As List(Of String)
         Dim m = Regex.Match(st, "^\s*CREATE\s+TABLE\s+(.+?)\s*\((.*)\)[^)]*$", RegexOptions.IgnoreCase Or RegexOptions.Singleline)
@@ -128,6 +129,7 @@ Module Schema
                 Dim s = col & " " & typ & args
                 If Regex.IsMatch(rest, "\bNOT\s+NULL\b", IC) Then s &= " NOT NULL"
                 If Regex.IsMatch(rest, "\bPRIMARY\s+KEY\b", IC) Then s &= " PRIMARY KEY"
+                If Regex.IsMatch(typ, "int$|money$|^(decimal|numeric|float|real)$") Then s &= " CHECK (typeof(" & col & ") <> 'text')"
                 Dim d = Regex.Match(rest, "\bDEFAULT\s*(\((?:[^()]|\((?:[^()]|\([^()]*\))*\))*\)|N?'(?:[^']|'')*'|[\w.+-]+)", IC)
                 If d.Success Then s &= " DEFAULT (" & SqlRunner.Translate(d.Groups(1).Value, Nothing) & ")"
                 cols.Add(s)
