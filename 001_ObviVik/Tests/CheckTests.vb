@@ -44,9 +44,17 @@ Public Class CheckTests
         FreshCustomers("Adams")
         Sql("INSERT INTO CheckMaintanance (AccountNumber, CompanyName, Bad) VALUES ('777', 'Globex', 0)")
         OnUI(Sub()
-                 Dim cash = StartCheck(OpenMain(), "777")
-                 Assert.Equal("Globex", cash.txtCompanyName.Text)
-                 FinishCheck(cash, "Globex", "40")
+                 Dim frm = OpenMain()
+                 ' With a pool of one connection, a lookup that kept its reader open would leave the save waiting until it times out.
+                 Dim kept = modGlobal.strSQLCnxn
+                 modGlobal.strSQLCnxn = kept & ";Max Pool Size=1;Connect Timeout=3"
+                 Try
+                     Dim cash = StartCheck(frm, "777")
+                     Assert.Equal("Globex", cash.txtCompanyName.Text)
+                     FinishCheck(cash, "Globex", "40")
+                 Finally
+                     modGlobal.strSQLCnxn = kept
+                 End Try
              End Sub)
         Assert.Equal(1, CInt(Sql("SELECT COUNT(*) FROM CheckMaintanance")))
         Assert.Equal(1, CInt(Sql("SELECT COUNT(*) FROM DetailsAmounts WHERE AccountNumber = '777'")))

@@ -1,6 +1,6 @@
 ''' <summary>
-''' The class library's search text (Func.getMoreString, as the main page's Filter button calls it)
-''' and the reading of connectionstring.txt.
+''' The class library's search text (Func.getMoreString, as the main page's Filter button calls it),
+''' its field-description lookup, and the reading of connectionstring.txt.
 ''' </summary>
 <Collection("UI")>
 Public Class ClassLibraryTests
@@ -18,6 +18,18 @@ Public Class ClassLibraryTests
         Assert.Equal(" [dbo].[CustData].[BirthDate]<> '01/02/80' ", Condition("BirthDate", "<>", "01/02/80"))
         Assert.Equal(" [dbo].[CustData].[IDCust] > 5 and [dbo].[CustData].[BirthDate]<> '01/02/80' ", Condition("BirthDate", "<>", "01/02/80", " [dbo].[CustData].[IDCust] > 5 and"))
         Assert.Equal("", Condition("LastName", "[ALL]", "Smith"))
+    End Sub
+
+    <Fact>
+    Public Sub FieldDescriptionLookupGivesItsConnectionBack()
+        ' With a pool of one, a lookup that kept its connection would leave the next one waiting until it times out.
+        Dim oneConnection = ConnectionText & ";Max Pool Size=1;Connect Timeout=3"
+        For i As Integer = 1 To 2
+            Assert.Equal("", New ClassLibrary.Func().getFieldDescription(oneConnection, "dbo", "CustData", "LastName"))
+        Next
+        Using cnx As New SqlConnection(oneConnection)
+            cnx.Open()
+        End Using
     End Sub
 
     <Fact>
