@@ -229,13 +229,14 @@ Partial Public Class FrmMain
                             MsgBox(" Record successfully added! ", MsgBoxStyle.Information, " Success ")
                             CancelAction()
                         End If
-                        ' No row changed means another user changed the record since it was
-                        ' read (its stamp differs), so the edits were not saved.
-                        If scrMode_frmdbo_CustData = "Edit" And CmdResults = 0 Then
-                            MsgBox(" Record was changed by another user! Your changes were not saved. ", MsgBoxStyle.Exclamation, " Not Saved ")
-                            CancelAction()
-                        ElseIf scrMode_frmdbo_CustData = "Edit" Then
-                            MsgBox(" Record successfully updated! ", MsgBoxStyle.Information, " Success ")
+                        If scrMode_frmdbo_CustData = "Edit" Then
+                            ' No row changed means another user changed the record since it was
+                            ' read (its stamp differs), so the edits were not saved.
+                            If CmdResults = 0 Then
+                                MsgBox(" Record was changed by another user! Your changes were not saved. ", MsgBoxStyle.Exclamation, " Not Saved ")
+                            Else
+                                MsgBox(" Record successfully updated! ", MsgBoxStyle.Information, " Success ")
+                            End If
                             CancelAction()
                         End If
                     Catch ex As SqlException

@@ -126,7 +126,6 @@ Friend Class frmAsciiInput
         Dim cntr As Integer
         ' lastSSN holds the CustId of the previous detail row.
         Dim lastSSN As Integer
-        Dim custRow As DataRow
 
         Dim Amount As Integer
         Dim DetailNumber As Short
