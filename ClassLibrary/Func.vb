@@ -70,7 +70,7 @@ Public Class Func
 
     End Function
 
-    Public Function getLocalString(ByVal mfldType As String, ByVal mCondition As String, ByVal mType As Integer, ByVal cmbSelectValue As String, ByVal searchOwner As String, ByVal searchTable As String, ByVal cmbConditionText As String, ByVal txtFilterText As String, ByVal mCriteria As String, ByVal xxxGet As String) As String
+    Public Function getLocalString(ByVal mfldType As String, ByVal mCondition As String, ByVal mType As Integer, ByVal cmbSelectValue As String, ByVal searchOwner As String, ByVal searchTable As String, ByVal cmbConditionText As String, ByVal txtFilterText As String, ByVal mCriteria As String, ByVal searchString As String) As String
         DispMessage()
 
         ' mType:
@@ -78,24 +78,15 @@ Public Class Func
         ' 3 = Boolean
         ' 4 = Date/Time
 
-        Dim i, pos1, pos2 As Integer
-        i = 0
-        pos2 = 1
-        pos1 = 0
-
         ' find cmbSelectValue's current field type
-        Dim j, pos3, pos4 As Integer
-        j = 0
+        Dim pos3, pos4 As Integer
         pos4 = 1
         pos3 = 0
-        pos4 = 1
-        j = 0
 
         While True
 
             ' look for the next delimiter:
             pos3 = InStr(Mid(mfldType, pos4, mfldType.Length), ",")
-            j = j + 1
 
             If pos3 = 0 Then Return ""
 
@@ -105,38 +96,36 @@ Public Class Func
                 ' determine correct type of SQL Filter string:
                 If mType = 2 Then
                     ' build first part of the SQL filter string:
-                    xxxGet = xxxGet & " [" & SqlName(searchOwner) & "].[" & SqlName(searchTable) & "].[" & SqlName(cmbSelectValue) & "] " _
+                    searchString = searchString & " [" & SqlName(searchOwner) & "].[" & SqlName(searchTable) & "].[" & SqlName(cmbSelectValue) & "] " _
                         & cmbConditionText & " " & SqlNumber(txtFilterText) & " " & mCriteria
 
                 ElseIf mType = 3 Then
                     ' build first part of the SQL filter string:
-                    xxxGet = xxxGet & " [" & SqlName(searchOwner) & "].[" & SqlName(searchTable) & "].[" & SqlName(cmbSelectValue) & "]" _
+                    searchString = searchString & " [" & SqlName(searchOwner) & "].[" & SqlName(searchTable) & "].[" & SqlName(cmbSelectValue) & "]" _
                         & cmbConditionText & " " & IIf(txtFilterText = "True", 1, 0) & " " & mCriteria
 
                 ElseIf mType = 4 Then
                     ' build first part of the SQL filter string:
-                    xxxGet = xxxGet & " [" & SqlName(searchOwner) & "].[" & SqlName(searchTable) & "].[" & SqlName(cmbSelectValue) & "]" _
+                    searchString = searchString & " [" & SqlName(searchOwner) & "].[" & SqlName(searchTable) & "].[" & SqlName(cmbSelectValue) & "]" _
                         & cmbConditionText & " '" & SqlLiteral(txtFilterText) & "' " & mCriteria
 
                 End If
 
-                Return xxxGet
+                Return searchString
             End If
             pos4 = pos4 + pos3 + 1
         End While
 
     End Function
 
-    Public Function getForeignString(ByVal mCondition As String, ByVal mPerc As Boolean, ByVal cmbSelectValue As String, ByVal txtFilterText As String, ByVal fldForeignHeading As String, ByVal fldForeignString As String, ByVal mCriteria As String, ByVal xxxGet As String) As String
+    Public Function getForeignString(ByVal mCondition As String, ByVal mPerc As Boolean, ByVal cmbSelectValue As String, ByVal txtFilterText As String, ByVal fldForeignHeading As String, ByVal fldForeignString As String, ByVal mCriteria As String, ByVal searchString As String) As String
         DispMessage()
 
         Dim searchfld As String = ""
 
         ' get varname from fldForeignString
         Dim i, pos1, pos2, pos3, pos4, y As Integer
-        i = 1
         pos3 = 0
-        pos1 = 0
         y = 0
         pos2 = 1
         pos4 = 0
@@ -157,27 +146,27 @@ Public Class Func
                     If y = pos1 Then
                         searchfld = Mid(fldForeignString, pos2, pos4 - 1)
                         If mPerc Then
-                            xxxGet = xxxGet & " " & searchfld & " " & mCondition & " '" & SqlLiteral(txtFilterText) _
+                            searchString = searchString & " " & searchfld & " " & mCondition & " '" & SqlLiteral(txtFilterText) _
                             & "%' " & mCriteria
                         Else
-                            xxxGet = xxxGet & " " & searchfld & " " & mCondition & " '" & SqlLiteral(txtFilterText) _
+                            searchString = searchString & " " & searchfld & " " & mCondition & " '" & SqlLiteral(txtFilterText) _
                             & "' " & mCriteria
                         End If
-                        Return xxxGet
+                        Return searchString
                     End If
                     pos2 = pos2 + pos4 + 1
                 End While
 
             End If
 
-            If searchfld <> "" Then Return xxxGet
+            If searchfld <> "" Then Return searchString
             i = i + pos3 + 1
 
         End While
 
     End Function
 
-    Public Function getMoreString(ByVal fldBoolean As String, ByVal fldDate As String, ByVal fldNum As String, ByVal fldNumDot As String, ByVal cmbSelectValue As String, ByVal searchOwner As String, ByVal searchTable As String, ByVal cmbConditionText As String, ByVal txtFilterText As String, ByVal fldForeignHeading As String, ByVal fldForeignString As String, ByVal mCriteria As String, ByVal xxxGet As String) As String
+    Public Function getMoreString(ByVal fldBoolean As String, ByVal fldDate As String, ByVal fldNum As String, ByVal fldNumDot As String, ByVal cmbSelectValue As String, ByVal searchOwner As String, ByVal searchTable As String, ByVal cmbConditionText As String, ByVal txtFilterText As String, ByVal fldForeignHeading As String, ByVal fldForeignString As String, ByVal mCriteria As String, ByVal searchString As String) As String
         DispMessage()
 
         Dim searchfld As String = ""
@@ -186,9 +175,9 @@ Public Class Func
             cmbConditionText = "not like" Then
             ' check if it's the many type (on the other side)
             searchfld = getForeignString(cmbConditionText, True, cmbSelectValue, txtFilterText, fldForeignHeading, fldForeignString, _
-                                       mCriteria, xxxGet)
+                                       mCriteria, searchString)
             If searchfld = "" Then
-                xxxGet = xxxGet & " " & "[" & SqlName(searchOwner) & "].[" & SqlName(searchTable) & "].[" & SqlName(cmbSelectValue) & "] " & cmbConditionText & " '" & SqlLiteral(txtFilterText) _
+                searchString = searchString & " " & "[" & SqlName(searchOwner) & "].[" & SqlName(searchTable) & "].[" & SqlName(cmbSelectValue) & "] " & cmbConditionText & " '" & SqlLiteral(txtFilterText) _
                      & "%' " & mCriteria
             End If
         End If
@@ -200,20 +189,20 @@ Public Class Func
 
             ' if it's the many type (on the other side)
             searchfld = getForeignString(cmbConditionText, False, cmbSelectValue, txtFilterText, fldForeignHeading, fldForeignString, _
-                                       mCriteria, xxxGet)
+                                       mCriteria, searchString)
 
             If searchfld = "" Then
                 'Before we pass this off to the local table we need to verify that the field value is not another numeric type that
                 'we should be grabbing
-                searchfld = getLocalString(fldBoolean, cmbConditionText, 3, cmbSelectValue, searchOwner, searchTable, cmbConditionText, txtFilterText, mCriteria, xxxGet)
+                searchfld = getLocalString(fldBoolean, cmbConditionText, 3, cmbSelectValue, searchOwner, searchTable, cmbConditionText, txtFilterText, mCriteria, searchString)
                 If searchfld = "" Then
-                    searchfld = getLocalString(fldNum, cmbConditionText, 2, cmbSelectValue, searchOwner, searchTable, cmbConditionText, txtFilterText, mCriteria, xxxGet)
+                    searchfld = getLocalString(fldNum, cmbConditionText, 2, cmbSelectValue, searchOwner, searchTable, cmbConditionText, txtFilterText, mCriteria, searchString)
                     If searchfld = "" Then
-                        searchfld = getLocalString(fldNumDot, cmbConditionText, 2, cmbSelectValue, searchOwner, searchTable, cmbConditionText, txtFilterText, mCriteria, xxxGet)
+                        searchfld = getLocalString(fldNumDot, cmbConditionText, 2, cmbSelectValue, searchOwner, searchTable, cmbConditionText, txtFilterText, mCriteria, searchString)
                         If searchfld = "" Then
-                            searchfld = getLocalString(fldDate, cmbConditionText, 4, cmbSelectValue, searchOwner, searchTable, cmbConditionText, txtFilterText, mCriteria, xxxGet)
+                            searchfld = getLocalString(fldDate, cmbConditionText, 4, cmbSelectValue, searchOwner, searchTable, cmbConditionText, txtFilterText, mCriteria, searchString)
                             If searchfld = "" Then
-                                xxxGet = xxxGet & " " & "[" & SqlName(searchOwner) & "].[" & SqlName(searchTable) & "].[" & SqlName(cmbSelectValue) & "]" & cmbConditionText & " '" & SqlLiteral(txtFilterText) & "' " & mCriteria
+                                searchString = searchString & " " & "[" & SqlName(searchOwner) & "].[" & SqlName(searchTable) & "].[" & SqlName(cmbSelectValue) & "]" & cmbConditionText & " '" & SqlLiteral(txtFilterText) & "' " & mCriteria
                             End If
                         End If
                     End If
@@ -221,7 +210,7 @@ Public Class Func
             End If
         End If
 
-        If searchfld = "" Then Return xxxGet
+        If searchfld = "" Then Return searchString
 
         Return searchfld
     End Function
