@@ -127,10 +127,10 @@ Public Class FrmCashCheck
 
         'Insert into database
 
-        Dim straccount As String = cmbInstrument.Text
+        Dim strInstrument As String = cmbInstrument.Text
         ' Keeps the code letter, e.g. "A = payroll check" becomes "A". The check above guarantees
         ' at least one character.
-        straccount = straccount.Substring(0, 1)
+        strInstrument = strInstrument.Substring(0, 1)
 
         SQLConn = New SqlConnection(strSQLCnxn)
         SQLCmd = New SqlCommand
@@ -140,34 +140,34 @@ Public Class FrmCashCheck
             .CommandType = CommandType.Text
             .CommandText = "Insert into DetailsAmounts(AccountNumber,Amount,CheckNumber,Date,Time,CustID,TypeOfInstrument) Values (@AccountNumber,@Amount,@CheckNumber,@Date,@Time,@CustID,@TypeOfInstrument)"
 
-            Dim param1 As SqlParameter
-            param1 = New SqlParameter("@AccountNumber", txtAccountNumber.Text)
-            .Parameters.Add(param1)
+            Dim prmAccountNumber As SqlParameter
+            prmAccountNumber = New SqlParameter("@AccountNumber", txtAccountNumber.Text)
+            .Parameters.Add(prmAccountNumber)
 
-            Dim param2 As SqlParameter
-            param2 = New SqlParameter("@Amount", txtAmount.Text)
-            .Parameters.Add(param2)
+            Dim prmAmount As SqlParameter
+            prmAmount = New SqlParameter("@Amount", txtAmount.Text)
+            .Parameters.Add(prmAmount)
 
-            Dim param3 As SqlParameter
-            param3 = New SqlParameter("@CheckNumber", txtCheckNumber.Text)
-            .Parameters.Add(param3)
+            Dim prmCheckNumber As SqlParameter
+            prmCheckNumber = New SqlParameter("@CheckNumber", txtCheckNumber.Text)
+            .Parameters.Add(prmCheckNumber)
 
-            Dim param6 As SqlParameter
+            Dim prmDate As SqlParameter
             ' @Date holds today at midnight; @Time holds the full current timestamp.
-            param6 = New SqlParameter("@Date", Date.Today)
-            .Parameters.Add(param6)
+            prmDate = New SqlParameter("@Date", Date.Today)
+            .Parameters.Add(prmDate)
 
-            Dim param7 As SqlParameter
-            param7 = New SqlParameter("@Time", Date.Now)
-            .Parameters.Add(param7)
+            Dim prmTime As SqlParameter
+            prmTime = New SqlParameter("@Time", Date.Now)
+            .Parameters.Add(prmTime)
 
-            Dim param4 As SqlParameter
-            param4 = New SqlParameter("@CustID", txtCustID.Text)
-            .Parameters.Add(param4)
+            Dim prmCustID As SqlParameter
+            prmCustID = New SqlParameter("@CustID", txtCustID.Text)
+            .Parameters.Add(prmCustID)
 
-            Dim param5 As SqlParameter
-            param5 = New SqlParameter("@TypeOfInstrument", straccount)
-            .Parameters.Add(param5)
+            Dim prmTypeOfInstrument As SqlParameter
+            prmTypeOfInstrument = New SqlParameter("@TypeOfInstrument", strInstrument)
+            .Parameters.Add(prmTypeOfInstrument)
 
             SQLConn.Open()
 

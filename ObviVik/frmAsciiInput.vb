@@ -124,8 +124,8 @@ Friend Class frmAsciiInput
         Dim detailRows As Integer = datSet.Tables("DetailsAmounts").Rows.Count
 
         Dim cntr As Integer
-        ' lastSSN holds the CustId of the previous detail row.
-        Dim lastSSN As Integer
+        ' The CustId of the previous detail row.
+        Dim lastCustID As Integer
 
         Dim Amount As Integer
         Dim DetailNumber As Short
@@ -137,7 +137,6 @@ Friend Class frmAsciiInput
         RecordNumber = 3
         Dim TaxPayerCount As Short
         Dim Trailer_Data As String
-        Dim X As String
 
         ' One pass per detail row, and one more that writes the last customer's C record.
         For cntrRow As Integer = 0 To detailRows
@@ -151,7 +150,7 @@ Friend Class frmAsciiInput
                 Else
                     ' if a new Taxpayer is found
                     ' write the Taxpayer subtotoal record Row Type =C
-                    If lastSSN <> datSet.Tables("DetailsAmounts").Rows(cntr)("CustId") Or DetailNumber = detailRows + 3 Then
+                    If lastCustID <> datSet.Tables("DetailsAmounts").Rows(cntr)("CustId") Or DetailNumber = detailRows + 3 Then
                         ' A C record is written when the CustId changes. cntr is first stepped
                         ' back one, so the name and Social come from the previous customer's last
                         ' row, and then it is restored.
@@ -182,7 +181,7 @@ Friend Class frmAsciiInput
                 If DetailNumber = detailRows + 3 Then
                     Exit For
                 End If
-                lastSSN = datSet.Tables("DetailsAmounts").Rows(cntr)("CustId")
+                lastCustID = datSet.Tables("DetailsAmounts").Rows(cntr)("CustId")
                 strData = ""
 
                 ' Record Type
@@ -196,8 +195,7 @@ Friend Class frmAsciiInput
                 strData = strData & SetToSize(IIf(IsDBNull(datSet.Tables("CustData").Rows(cntr)("IdentificationNumber")), "", datSet.Tables("CustData").Rows(cntr)("IdentificationNumber")), 20)
                 strData = strData & SetToSize(datSet.Tables("DetailsAmounts").Rows(cntr)("TypeofInstrument"), 1)
                 ' Amount
-                X = Format(datSet.Tables("DetailsAmounts").Rows(cntr)("Amount"), "#") & "00"
-                strData = strData & SetToSize(X, 15)
+                strData = strData & SetToSize(Format(datSet.Tables("DetailsAmounts").Rows(cntr)("Amount"), "#") & "00", 15)
 
                 strData = strData & SetToSize(datSet.Tables("CustData").Rows(cntr)("LastName"), 40)
                 strData = strData & SetToSize(datSet.Tables("CustData").Rows(cntr)("FirstName"), 40)
@@ -219,7 +217,7 @@ Friend Class frmAsciiInput
                 cntr = cntr + 1
                 If cntr >= datSet.Tables("CustData").Rows.Count Then
                     cntr = cntr - 1
-                    lastSSN = datSet.Tables("DetailsAmounts").Rows(cntr)("CustId")
+                    lastCustID = datSet.Tables("DetailsAmounts").Rows(cntr)("CustId")
                 End If
             End If
         Next
@@ -310,12 +308,12 @@ ReportError:
 	
     Private Function SaveTextToFile(ByVal strData As String, ByVal FullPath As String, Optional ByRef ErrInfo As String = "") As Boolean
         Dim bAns As Boolean = False
-        Dim objReader As StreamWriter
+        Dim objWriter As StreamWriter
         Try
             ' This StreamWriter constructor creates the file or overwrites an existing one.
-            objReader = New StreamWriter(FullPath)
-            objReader.Write(strData)
-            objReader.Close()
+            objWriter = New StreamWriter(FullPath)
+            objWriter.Write(strData)
+            objWriter.Close()
             bAns = True
         Catch Ex As Exception
             ' don't need the error info right now just leave
