@@ -19,14 +19,14 @@ Partial Public Class FrmMain
             .CommandText = "SELECT IDENT_CURRENT('[dbo].[CustData]')"
             Try
                 SQLCnx.Open()
-                sisIdent_Current = .ExecuteScalar
+                ident_Current = .ExecuteScalar
             Catch ex As Exception
                 MsgBox(ex.Message)
             End Try
             ' Runs on the connection opened above, so it fails whenever that Open failed.
             .CommandText = "SELECT IDENT_INCR('[dbo].[CustData]')"
             Try
-                sisIdent_Incr = .ExecuteScalar
+                ident_Incr = .ExecuteScalar
             Catch ex As Exception
                 MsgBox(ex.Message)
             End Try
@@ -43,20 +43,20 @@ Partial Public Class FrmMain
 
         ' Cleared first so that a failed query leaves 0 here rather than a value from an earlier
         ' call.
-        sisIdent_Current = 0
+        ident_Current = 0
         getIdent_Current()
 
         ' IDENT_CURRENT also returns the seed when the table has never held rows, so 1 can mean
         ' "empty" or "one row with ID 1". Outside Add mode 1 is shown as is. In Add mode it is
         ' stepped by the increment like any other value.
-        If sisIdent_Current = 1 Then
+        If ident_Current = 1 Then
             If scrMode_frmdbo_CustData <> "Add" Then
-                txtIDCust.Text = sisIdent_Current
+                txtIDCust.Text = ident_Current
             ElseIf scrMode_frmdbo_CustData = "Add" Then
-                txtIDCust.Text = sisIdent_Current + sisIdent_Incr
+                txtIDCust.Text = ident_Current + ident_Incr
             End If
         Else
-            txtIDCust.Text = sisIdent_Current + sisIdent_Incr
+            txtIDCust.Text = ident_Current + ident_Incr
         End If
 
         ' Relative to the startup folder. It matches the file name cmdmainsave_Click writes, since
@@ -647,7 +647,7 @@ Partial Public Class FrmMain
     End Sub
 
     Private Sub cmdshowall_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmdshowall.Click
-        filterRec1()
+        filterAllRec()
     End Sub
 
     Private Sub topToolBar_ButtonClick(ByVal sender As Object, ByVal e As System.Windows.Forms.ToolBarButtonClickEventArgs) Handles topToolBar.ButtonClick
@@ -657,7 +657,7 @@ Partial Public Class FrmMain
                 filterRec()
                 CurrentRecord()
             Case 3 'All
-                filterRec1()
+                filterAllRec()
         End Select
     End Sub
 

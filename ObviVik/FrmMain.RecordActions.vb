@@ -389,10 +389,10 @@ Partial Public Class FrmMain
         End If
 
     End Sub
-    Sub filterRec1()
+    Sub filterAllRec()
 
-        ' Same as filterRec, but the keys come from GetDataSet2.
-        GetDataSet2()
+        ' Same as filterRec, but the keys come from GetAllDataSet.
+        GetAllDataSet()
 
         If recCount > 0 Then
             searchKeyCustData0 = arrKey(0, 0)
@@ -415,7 +415,7 @@ Partial Public Class FrmMain
         Dim tempImageFile As String = Path.Combine(Application.StartupPath, "Pictures", "TempPic.jpg")
         ' Holds the path of the customer's own photo: the startup folder, then \Pictures\, then
         ' the IDCust value followed by .jpg.
-        Dim tempImageFile1 As String
+        Dim customerImageFile As String
 
         SQLCnx = New SqlConnection(strSQLCnxn)
         SQLCmd = New SqlCommand
@@ -456,9 +456,9 @@ Partial Public Class FrmMain
 
                     'set image picture file
                     'check for ID.jpg
-                    tempImageFile1 = Application.StartupPath & "\Pictures\" & txtIDCust.Text & ".jpg"
+                    customerImageFile = Application.StartupPath & "\Pictures\" & txtIDCust.Text & ".jpg"
 
-                    If File.Exists(tempImageFile1) Then
+                    If File.Exists(customerImageFile) Then
                         If picOutput1.Image IsNot Nothing Then
                             picOutput1.Image.Dispose()
                         End If
@@ -466,7 +466,7 @@ Partial Public Class FrmMain
                         ' is shown from a copy in TempPic.jpg and the customer's own file stays
                         ' free to be replaced or deleted. The previous image is disposed first;
                         ' otherwise its lock on TempPic.jpg would make this overwrite fail.
-                        File.Copy(tempImageFile1, tempImageFile, True)
+                        File.Copy(customerImageFile, tempImageFile, True)
                         ' Mono's libgdiplus paints a 24-bit image read from a file black when it is drawn
                         ' at its own size, and a photo saved from this box has the box's size. A 32-bit
                         ' copy paints, so the photo is shown through one.

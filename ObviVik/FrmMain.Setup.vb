@@ -776,7 +776,7 @@ Partial Public Class FrmMain
     End Sub
 
     ' All customers: the search condition is dropped.
-    Private Sub GetDataSet2()
+    Private Sub GetAllDataSet()
         strSQL = ""
         GetDataSet()
     End Sub
@@ -898,7 +898,7 @@ Partial Public Class FrmMain
     Dim searchKeyCustData0 As Object
     ' Column name that the caption chosen in cmbSelect maps to.
     Dim cmbSelectValue As String = "[Select]"
-    Dim sisIdent_Current, sisIdent_Incr As Decimal
+    Dim ident_Current, ident_Incr As Decimal
     Dim CL As ClassLibrary.Func
 
 #End Region
@@ -953,7 +953,7 @@ Partial Public Class FrmMain
         searchKeyCustData0 = id
         If CurrentIndex() < 0 Then
             ' The customer is outside the current filter: every customer is loaded again.
-            GetDataSet2()
+            GetAllDataSet()
             searchKeyCustData0 = id
         End If
         PopulateRecord()
