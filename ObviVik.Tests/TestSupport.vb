@@ -23,10 +23,20 @@ Module TestSupport
         If failure IsNot Nothing Then Throw New Exception(failure.Message, failure)
     End Sub
 
+    ' Now and then Mono cannot open the X display for the first control of the test host, and
+    ' that stays so for the whole process: every test then fails at once with the reason, which
+    ' .ci/test looks for to run the tests once more, rather than waiting on a UI thread that died.
     Private Sub StartUI()
         Dim ready As New Threading.ManualResetEvent(False)
+        Dim failure As Exception = Nothing
         Dim thread As New Threading.Thread(Sub()
-                                               uiControl = New Control
+                                               Try
+                                                   uiControl = New Control
+                                               Catch ex As Exception
+                                                   failure = ex.GetBaseException
+                                                   ready.Set()
+                                                   Return
+                                               End Try
                                                uiControl.CreateControl()
                                                Dim closer As New Timer With {.Interval = 100}
                                                AddHandler closer.Tick, AddressOf AnswerMessageBoxes
@@ -38,6 +48,7 @@ Module TestSupport
         thread.IsBackground = True
         thread.Start()
         ready.WaitOne()
+        If failure IsNot Nothing Then Throw New Exception(failure.Message, failure)
     End Sub
 
     Private Sub AnswerMessageBoxes(ByVal sender As Object, ByVal e As EventArgs)
